@@ -151,7 +151,7 @@ Partial Class DAEnetIP3_Demo
         Me.GroupBox1.Size = New System.Drawing.Size(177, 284)
         Me.GroupBox1.TabIndex = 0
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "Setl Digital Outputs (PortA)"
+        Me.GroupBox1.Text = "Set Digital Outputs (PortA)"
         '
         'Label2
         '
