@@ -140,9 +140,13 @@ Public Class DAEnetIP3_Demo
         ' "00ASG=0201;".
         StrToSend = tfSerAddr.Text & "ASG=" & iDat1 & iDat0 & ";"
 
-        rtLog.AppendText("Send: " & StrToSend & vbCrLf)
-        SerialPort1.Write(StrToSend)
-        System.Threading.Thread.Sleep(100)
+        Try
+            SerialPort1.Write(StrToSend)
+            rtLog.AppendText("Send: " & StrToSend & vbCrLf)
+            System.Threading.Thread.Sleep(100)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 
@@ -176,9 +180,13 @@ Public Class DAEnetIP3_Demo
 
         ' Asks for the digital input byte. The "BVG" reply is parsed in ProcessCommand.
         StrTmp = tfSerAddr.Text & "BVG=?;"
-        SerialPort1.Write(StrTmp)
-        rtLog.AppendText("Send: " & StrTmp & vbCrLf)
-        System.Threading.Thread.Sleep(100)
+        Try
+            SerialPort1.Write(StrTmp)
+            rtLog.AppendText("Send: " & StrTmp & vbCrLf)
+            System.Threading.Thread.Sleep(100)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 
@@ -188,9 +196,13 @@ Public Class DAEnetIP3_Demo
 
         ' Asks for all sixteen output states. The "ASG" reply is parsed in ProcessCommand.
         StrTmp = tfSerAddr.Text & "ASG=?;"
-        SerialPort1.Write(StrTmp)
-        rtLog.AppendText("Send: " & StrTmp & vbCrLf)
-        System.Threading.Thread.Sleep(100)
+        Try
+            SerialPort1.Write(StrTmp)
+            rtLog.AppendText("Send: " & StrTmp & vbCrLf)
+            System.Threading.Thread.Sleep(100)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 
@@ -369,9 +381,9 @@ Public Class DAEnetIP3_Demo
         ' If these threads are different, it returns true.
         If Me.rtLog.InvokeRequired Then
             Dim d As New SetTextCallback(AddressOf ProcessCommand)
-            ' Invoke waits until the UI thread has run the call, so frames are handled one at a
-            ' time and in arrival order.
-            Me.Invoke(d, New Object() {[text]})
+            ' BeginInvoke queues the call without waiting, so the receive thread never blocks a
+            ' Close; the UI thread still handles frames one at a time and in arrival order.
+            Me.BeginInvoke(d, New Object() {[text]})
         Else
             ' This local shadows the receive buffer field of the same name, so parsing here never
             ' alters the bytes still waiting in that buffer.

@@ -28,8 +28,10 @@ Public Class JobTests
     <Fact>
     Public Sub SetAllSendsHighByteFirstAndTicksSendNothing()
         Using link As New Link("")
-            link.Open()
             link.Form.cbDOAtATime.Checked = True
+            Assert.True(link.ClickToMessageBox(link.Form.bnSetDO))
+            Assert.DoesNotContain("Send:", link.Form.rtLog.Text)
+            link.Open()
             link.Form.cbDO0.Checked = True
             link.Form.cbDO9.Checked = True
             link.Form.cbDO15.Checked = True
@@ -42,6 +44,7 @@ Public Class JobTests
     <Fact>
     Public Sub GetDOTicksTheOutputsTheBoardHolds()
         Using link As New Link("")
+            Assert.True(link.ClickToMessageBox(link.Form.Button1))
             link.Open()
             link.Form.cbDO0.Checked = True
             link.Form.cbDO9.Checked = True
@@ -55,6 +58,7 @@ Public Class JobTests
     <Fact>
     Public Sub GetDITicksBitNToDIn()
         Using link As New Link("A5")
+            Assert.True(link.ClickToMessageBox(link.Form.Button3))
             link.Open()
             link.Form.Button3.PerformClick()
             Assert.True(Link.WaitFor(Function() link.Form.cbDI7.Checked))
