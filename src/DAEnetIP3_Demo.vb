@@ -223,7 +223,7 @@ Public Class DAEnetIP3_Demo
         End Try
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDO0.CheckedChanged
+    Private Sub cbDO0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDO0.CheckedChanged
 
         SetSingleRelay("0", cbDO0.Checked)
 
@@ -295,7 +295,7 @@ Public Class DAEnetIP3_Demo
 
     End Sub
 
-    Private Sub cbDO012_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDO12.CheckedChanged
+    Private Sub cbDO12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDO12.CheckedChanged
 
         SetSingleRelay("C", cbDO12.Checked)
 
@@ -327,7 +327,7 @@ Public Class DAEnetIP3_Demo
 
     End Sub
 
-    Private Sub Label15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles labAinVal5.Click
+    Private Sub labAinVal5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles labAinVal5.Click
 
     End Sub
 
