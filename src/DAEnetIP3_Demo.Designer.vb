@@ -47,7 +47,7 @@ Partial Class DAEnetIP3_Demo
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.bnGetDO = New System.Windows.Forms.Button()
         Me.cbDOState15 = New System.Windows.Forms.CheckBox()
         Me.cbDOState14 = New System.Windows.Forms.CheckBox()
         Me.cbDOState13 = New System.Windows.Forms.CheckBox()
@@ -65,7 +65,7 @@ Partial Class DAEnetIP3_Demo
         Me.cbDOState1 = New System.Windows.Forms.CheckBox()
         Me.cbDOState0 = New System.Windows.Forms.CheckBox()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
-        Me.btnGetAin0 = New System.Windows.Forms.Button()
+        Me.bnGetAI = New System.Windows.Forms.Button()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.cmbVinRange = New System.Windows.Forms.ComboBox()
         Me.cbVin = New System.Windows.Forms.CheckBox()
@@ -94,7 +94,7 @@ Partial Class DAEnetIP3_Demo
         Me.Label5 = New System.Windows.Forms.Label()
         Me.pbAin0 = New System.Windows.Forms.ProgressBar()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.bnGetDI = New System.Windows.Forms.Button()
         Me.cbDI7 = New System.Windows.Forms.CheckBox()
         Me.cbDI6 = New System.Windows.Forms.CheckBox()
         Me.cbDI5 = New System.Windows.Forms.CheckBox()
@@ -104,8 +104,8 @@ Partial Class DAEnetIP3_Demo
         Me.cbDI1 = New System.Windows.Forms.CheckBox()
         Me.cbDI0 = New System.Windows.Forms.CheckBox()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
-        Me.Button5 = New System.Windows.Forms.Button()
-        Me.Button4 = New System.Windows.Forms.Button()
+        Me.bnClose = New System.Windows.Forms.Button()
+        Me.bnOpen = New System.Windows.Forms.Button()
         Me.tfSerAddr = New System.Windows.Forms.TextBox()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.tfComBaud = New System.Windows.Forms.ComboBox()
@@ -114,7 +114,7 @@ Partial Class DAEnetIP3_Demo
         Me.Label21 = New System.Windows.Forms.Label()
         Me.SerialPort1 = New System.IO.Ports.SerialPort(Me.components)
         Me.GroupBox6 = New System.Windows.Forms.GroupBox()
-        Me.Button6 = New System.Windows.Forms.Button()
+        Me.bnClearLog = New System.Windows.Forms.Button()
         Me.rtLog = New System.Windows.Forms.RichTextBox()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -354,7 +354,7 @@ Partial Class DAEnetIP3_Demo
         '
         Me.GroupBox2.Controls.Add(Me.Label3)
         Me.GroupBox2.Controls.Add(Me.Label4)
-        Me.GroupBox2.Controls.Add(Me.Button1)
+        Me.GroupBox2.Controls.Add(Me.bnGetDO)
         Me.GroupBox2.Controls.Add(Me.cbDOState15)
         Me.GroupBox2.Controls.Add(Me.cbDOState14)
         Me.GroupBox2.Controls.Add(Me.cbDOState13)
@@ -396,14 +396,14 @@ Partial Class DAEnetIP3_Demo
         Me.Label4.TabIndex = 18
         Me.Label4.Text = "PortA_1"
         '
-        'Button1
+        'bnGetDO
         '
-        Me.Button1.Location = New System.Drawing.Point(12, 243)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(114, 24)
-        Me.Button1.TabIndex = 16
-        Me.Button1.Text = "Get DO"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.bnGetDO.Location = New System.Drawing.Point(12, 243)
+        Me.bnGetDO.Name = "bnGetDO"
+        Me.bnGetDO.Size = New System.Drawing.Size(114, 24)
+        Me.bnGetDO.TabIndex = 16
+        Me.bnGetDO.Text = "Get DO"
+        Me.bnGetDO.UseVisualStyleBackColor = True
         '
         'cbDOState15
         '
@@ -567,7 +567,7 @@ Partial Class DAEnetIP3_Demo
         '
         'GroupBox3
         '
-        Me.GroupBox3.Controls.Add(Me.btnGetAin0)
+        Me.GroupBox3.Controls.Add(Me.bnGetAI)
         Me.GroupBox3.Controls.Add(Me.Label6)
         Me.GroupBox3.Controls.Add(Me.cmbVinRange)
         Me.GroupBox3.Controls.Add(Me.cbVin)
@@ -602,14 +602,14 @@ Partial Class DAEnetIP3_Demo
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Analog Inputs (PortC)"
         '
-        'btnGetAin0
+        'bnGetAI
         '
-        Me.btnGetAin0.Location = New System.Drawing.Point(9, 243)
-        Me.btnGetAin0.Name = "btnGetAin0"
-        Me.btnGetAin0.Size = New System.Drawing.Size(139, 24)
-        Me.btnGetAin0.TabIndex = 47
-        Me.btnGetAin0.Text = "Get AI"
-        Me.btnGetAin0.UseVisualStyleBackColor = True
+        Me.bnGetAI.Location = New System.Drawing.Point(9, 243)
+        Me.bnGetAI.Name = "bnGetAI"
+        Me.bnGetAI.Size = New System.Drawing.Size(139, 24)
+        Me.bnGetAI.TabIndex = 47
+        Me.bnGetAI.Text = "Get AI"
+        Me.bnGetAI.UseVisualStyleBackColor = True
         '
         'Label6
         '
@@ -858,7 +858,7 @@ Partial Class DAEnetIP3_Demo
         '
         'GroupBox4
         '
-        Me.GroupBox4.Controls.Add(Me.Button3)
+        Me.GroupBox4.Controls.Add(Me.bnGetDI)
         Me.GroupBox4.Controls.Add(Me.cbDI7)
         Me.GroupBox4.Controls.Add(Me.cbDI6)
         Me.GroupBox4.Controls.Add(Me.cbDI5)
@@ -874,14 +874,14 @@ Partial Class DAEnetIP3_Demo
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "Digital Inputs (PortB)"
         '
-        'Button3
+        'bnGetDI
         '
-        Me.Button3.Location = New System.Drawing.Point(12, 45)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(114, 24)
-        Me.Button3.TabIndex = 17
-        Me.Button3.Text = "Get DI"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.bnGetDI.Location = New System.Drawing.Point(12, 45)
+        Me.bnGetDI.Name = "bnGetDI"
+        Me.bnGetDI.Size = New System.Drawing.Size(114, 24)
+        Me.bnGetDI.TabIndex = 17
+        Me.bnGetDI.Text = "Get DI"
+        Me.bnGetDI.UseVisualStyleBackColor = True
         '
         'cbDI7
         '
@@ -965,8 +965,8 @@ Partial Class DAEnetIP3_Demo
         '
         'GroupBox5
         '
-        Me.GroupBox5.Controls.Add(Me.Button5)
-        Me.GroupBox5.Controls.Add(Me.Button4)
+        Me.GroupBox5.Controls.Add(Me.bnClose)
+        Me.GroupBox5.Controls.Add(Me.bnOpen)
         Me.GroupBox5.Controls.Add(Me.tfSerAddr)
         Me.GroupBox5.Controls.Add(Me.Label23)
         Me.GroupBox5.Controls.Add(Me.tfComBaud)
@@ -980,23 +980,23 @@ Partial Class DAEnetIP3_Demo
         Me.GroupBox5.TabStop = False
         Me.GroupBox5.Text = "Settings"
         '
-        'Button5
+        'bnClose
         '
-        Me.Button5.Location = New System.Drawing.Point(245, 45)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(79, 24)
-        Me.Button5.TabIndex = 7
-        Me.Button5.Text = "Close"
-        Me.Button5.UseVisualStyleBackColor = True
+        Me.bnClose.Location = New System.Drawing.Point(245, 45)
+        Me.bnClose.Name = "bnClose"
+        Me.bnClose.Size = New System.Drawing.Size(79, 24)
+        Me.bnClose.TabIndex = 7
+        Me.bnClose.Text = "Close"
+        Me.bnClose.UseVisualStyleBackColor = True
         '
-        'Button4
+        'bnOpen
         '
-        Me.Button4.Location = New System.Drawing.Point(156, 45)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(79, 24)
-        Me.Button4.TabIndex = 6
-        Me.Button4.Text = "Open"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.bnOpen.Location = New System.Drawing.Point(156, 45)
+        Me.bnOpen.Name = "bnOpen"
+        Me.bnOpen.Size = New System.Drawing.Size(79, 24)
+        Me.bnOpen.TabIndex = 6
+        Me.bnOpen.Text = "Open"
+        Me.bnOpen.UseVisualStyleBackColor = True
         '
         'tfSerAddr
         '
@@ -1057,7 +1057,7 @@ Partial Class DAEnetIP3_Demo
         '
         'GroupBox6
         '
-        Me.GroupBox6.Controls.Add(Me.Button6)
+        Me.GroupBox6.Controls.Add(Me.bnClearLog)
         Me.GroupBox6.Controls.Add(Me.rtLog)
         Me.GroupBox6.Location = New System.Drawing.Point(834, 7)
         Me.GroupBox6.Name = "GroupBox6"
@@ -1066,14 +1066,14 @@ Partial Class DAEnetIP3_Demo
         Me.GroupBox6.TabStop = False
         Me.GroupBox6.Text = "Log"
         '
-        'Button6
+        'bnClearLog
         '
-        Me.Button6.Location = New System.Drawing.Point(6, 328)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(192, 29)
-        Me.Button6.TabIndex = 1
-        Me.Button6.Text = "Clear"
-        Me.Button6.UseVisualStyleBackColor = True
+        Me.bnClearLog.Location = New System.Drawing.Point(6, 328)
+        Me.bnClearLog.Name = "bnClearLog"
+        Me.bnClearLog.Size = New System.Drawing.Size(192, 29)
+        Me.bnClearLog.TabIndex = 1
+        Me.bnClearLog.Text = "Clear"
+        Me.bnClearLog.UseVisualStyleBackColor = True
         '
         'rtLog
         '
@@ -1134,7 +1134,7 @@ Partial Class DAEnetIP3_Demo
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents bnGetDO As System.Windows.Forms.Button
     Friend WithEvents cbDOState15 As System.Windows.Forms.CheckBox
     Friend WithEvents cbDOState14 As System.Windows.Forms.CheckBox
     Friend WithEvents cbDOState13 As System.Windows.Forms.CheckBox
@@ -1177,7 +1177,7 @@ Partial Class DAEnetIP3_Demo
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents pbAin0 As System.Windows.Forms.ProgressBar
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents bnGetDI As System.Windows.Forms.Button
     Friend WithEvents cbDI7 As System.Windows.Forms.CheckBox
     Friend WithEvents cbDI6 As System.Windows.Forms.CheckBox
     Friend WithEvents cbDI5 As System.Windows.Forms.CheckBox
@@ -1189,8 +1189,8 @@ Partial Class DAEnetIP3_Demo
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
     Friend WithEvents cbVin As System.Windows.Forms.CheckBox
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents bnClose As System.Windows.Forms.Button
+    Friend WithEvents bnOpen As System.Windows.Forms.Button
     Friend WithEvents tfSerAddr As System.Windows.Forms.TextBox
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents tfComBaud As System.Windows.Forms.ComboBox
@@ -1199,9 +1199,9 @@ Partial Class DAEnetIP3_Demo
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents rtLog As System.Windows.Forms.RichTextBox
-    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents bnClearLog As System.Windows.Forms.Button
     Friend WithEvents cmbVinRange As System.Windows.Forms.ComboBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents btnGetAin0 As System.Windows.Forms.Button
+    Friend WithEvents bnGetAI As System.Windows.Forms.Button
 
 End Class

@@ -206,7 +206,7 @@ Public Class DAEnetIP3_Demo
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub bnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnOpen.Click
         Try
             SerialPort1.PortName = tfComName.Text
             ' Val returns 0 for text that is not a number, and the BaudRate setter rejects that
@@ -319,7 +319,7 @@ Public Class DAEnetIP3_Demo
 
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub bnClearLog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnClearLog.Click
         rtLog.Clear()
     End Sub
 
@@ -331,7 +331,7 @@ Public Class DAEnetIP3_Demo
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub bnGetDO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnGetDO.Click
         GetDO()
     End Sub
 
@@ -597,7 +597,7 @@ Public Class DAEnetIP3_Demo
         strCurrCommand = ""
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub bnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnClose.Click
         Try
             SerialPort1.Close()
             rtLog.AppendText("Com Port closed" & vbCrLf)
@@ -613,11 +613,11 @@ Public Class DAEnetIP3_Demo
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub bnGetDI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnGetDI.Click
         GetDI()
     End Sub
 
-    Private Sub btnGetAin0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetAin0.Click
+    Private Sub bnGetAI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnGetAI.Click
         GetAI()
     End Sub
 End Class

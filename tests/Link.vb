@@ -36,7 +36,7 @@ Friend Class Link
     End Sub
 
     Friend Sub Open()
-        Form.Button4.PerformClick()
+        Form.bnOpen.PerformClick()
         Assert.Contains("Com Port opened", Form.rtLog.Text)
     End Sub
 

@@ -20,14 +20,14 @@ Public Class RuleTests
     Public Sub OpenErrorsEndInAMessageBoxNotAnOpenPort()
         Using link As New Link("")
             link.Form.tfComBaud.Text = "fast"
-            Assert.True(link.ClickToMessageBox(link.Form.Button4))
+            Assert.True(link.ClickToMessageBox(link.Form.bnOpen))
             link.Form.tfComBaud.Text = "9600"
             link.Form.tfComName.Text = link.Port & ".missing"
-            Assert.True(link.ClickToMessageBox(link.Form.Button4))
+            Assert.True(link.ClickToMessageBox(link.Form.bnOpen))
             Assert.DoesNotContain("Com Port opened", link.Form.rtLog.Text)
             link.Form.tfComName.Text = link.Port
             link.Open()
-            Assert.True(link.ClickToMessageBox(link.Form.Button4))
+            Assert.True(link.ClickToMessageBox(link.Form.bnOpen))
             Assert.Single(link.Form.rtLog.Lines, "Com Port opened")
         End Using
     End Sub
