@@ -385,62 +385,59 @@ Public Class DAEnetIP3_Demo
             ' Close; the UI thread still handles frames one at a time and in arrival order.
             Me.BeginInvoke(d, New Object() {[text]})
         Else
-            ' This local shadows the receive buffer field of the same name, so parsing here never
-            ' alters the bytes still waiting in that buffer.
-            Dim strCurrCommand As String = text
             Dim valText As String, valByte As Byte
 
             ' Replies begin with the two-character address from tfSerAddr, so the command letters
             ' start at position 3, the channel digit is at 5, and the value runs from 7 up to, but
             ' not including, the closing ";".
-            If Mid(strCurrCommand, 3, 1) = "C" Then
+            If Mid(text, 3, 1) = "C" Then
                 If cbVin.Checked = True Then
                     ' Len - 7 leaves out the trailing ";". For "00CV3=512;" (length 10) this gives
                     ' Mid(…, 7, 3) = "512".
-                    valText = Mid(strCurrCommand, 7, Len(strCurrCommand) - 7)
+                    valText = Mid(text, 7, Len(text) - 7)
                     ' Raw counts span 0..1023, so full scale maps to the range chosen in
                     ' cmbVinRange. For example, 512 * (2.5 / 1023) gives about 1.251.
                     valText = Str(Val(valText) * (Val(cmbVinRange.Text) / 1023))
                 Else
-                    valText = Mid(strCurrCommand, 7, Len(strCurrCommand) - 7)
+                    valText = Mid(text, 7, Len(text) - 7)
                 End If
 
                 ' Only one digit is read, so this relies on channels 0 to 7, which are the ones
                 ' GetAI polls.
-                Select Case Val(Mid(strCurrCommand, 5, 1))
+                Select Case Val(Mid(text, 5, 1))
 
                     Case 0
                         ' The bars have Maximum 1023. ProgressBar.Value throws if a reply holds a
                         ' number outside 0..1023.
-                        pbAin0.Value = Val(Mid(strCurrCommand, 7, Len(strCurrCommand) - 7))
+                        pbAin0.Value = Val(Mid(text, 7, Len(text) - 7))
                         labAinVal0.Text = valText
                     Case 1
-                        pbAin1.Value = Val(Mid(strCurrCommand, 7, Len(strCurrCommand) - 7))
+                        pbAin1.Value = Val(Mid(text, 7, Len(text) - 7))
                         labAinVal1.Text = valText
                     Case 2
-                        pbAin2.Value = Val(Mid(strCurrCommand, 7, Len(strCurrCommand) - 7))
+                        pbAin2.Value = Val(Mid(text, 7, Len(text) - 7))
                         labAinVal2.Text = valText
                     Case 3
-                        pbAin3.Value = Val(Mid(strCurrCommand, 7, Len(strCurrCommand) - 7))
+                        pbAin3.Value = Val(Mid(text, 7, Len(text) - 7))
                         labAinVal3.Text = valText
                     Case 4
-                        pbAin4.Value = Val(Mid(strCurrCommand, 7, Len(strCurrCommand) - 7))
+                        pbAin4.Value = Val(Mid(text, 7, Len(text) - 7))
                         labAinVal4.Text = valText
                     Case 5
-                        pbAin5.Value = Val(Mid(strCurrCommand, 7, Len(strCurrCommand) - 7))
+                        pbAin5.Value = Val(Mid(text, 7, Len(text) - 7))
                         labAinVal5.Text = valText
                     Case 6
-                        pbAin6.Value = Val(Mid(strCurrCommand, 7, Len(strCurrCommand) - 7))
+                        pbAin6.Value = Val(Mid(text, 7, Len(text) - 7))
                         labAinVal6.Text = valText
                     Case 7
-                        pbAin7.Value = Val(Mid(strCurrCommand, 7, Len(strCurrCommand) - 7))
+                        pbAin7.Value = Val(Mid(text, 7, Len(text) - 7))
                         labAinVal7.Text = valText
                 End Select
             End If
 
-            If Mid(strCurrCommand, 3, 3) = "BVG" Then
+            If Mid(text, 3, 3) = "BVG" Then
 
-                valText = Mid(strCurrCommand, 7, Len(strCurrCommand) - 7)
+                valText = Mid(text, 7, Len(text) - 7)
                 ' The input state comes as hexadecimal digits, and bit n maps to DIn. For example,
                 ' "A5" sets DI7, DI5, DI2 and DI0.
                 valByte = Val("&H" & valText)
@@ -487,13 +484,13 @@ Public Class DAEnetIP3_Demo
                 End If
             End If
 
-            If Mid(strCurrCommand, 3, 3) = "ASG" Then
+            If Mid(text, 3, 3) = "ASG" Then
 
                 Dim valText2 As String
 
                 ' The output state is four hex digits. The last two hold DO7..DO0 and the first
                 ' two hold DO15..DO8, the same order setAllRelays sends.
-                valText = Mid(strCurrCommand, 7, Len(strCurrCommand) - 7)
+                valText = Mid(text, 7, Len(text) - 7)
                 valText2 = Mid(valText, 3, 2)
                 valByte = Val("&H" & valText2)
 
@@ -538,7 +535,7 @@ Public Class DAEnetIP3_Demo
                     cbDOState0.Checked = True
                 End If
 
-                valText = Mid(strCurrCommand, 7, Len(strCurrCommand) - 7)
+                valText = Mid(text, 7, Len(text) - 7)
                 valText2 = Mid(valText, 1, 2)
                 valByte = Val("&H" & valText2)
 
@@ -586,7 +583,7 @@ Public Class DAEnetIP3_Demo
             End If
 
             ' The reply is logged only after the controls are updated.
-            rtLog.AppendText("Received: " & strCurrCommand & vbCrLf)
+            rtLog.AppendText("Received: " & text & vbCrLf)
 
         End If
 
