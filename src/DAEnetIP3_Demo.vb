@@ -344,7 +344,7 @@ Public Class DAEnetIP3_Demo
 
     End Sub
 
-    ' The ComPortDataReceived event arrives on a different thread, so we need to 
+    ' The DataReceived event arrives on a different thread, so we need to 
     ' marshal it back to the UI thread before modifying the TextBox.
     Private Sub SerialPort1_DataReceived(ByVal sender As System.Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         Dim ii As Integer = 1
@@ -376,7 +376,7 @@ Public Class DAEnetIP3_Demo
     Public Delegate Sub SetTextCallback(ByVal [text] As String)
     Private Sub ProcessCommand(ByVal [text] As String)
 
-        ' InvokeRequired required compares the thread ID of the
+        ' InvokeRequired compares the thread ID of the
         ' calling thread to the thread ID of the creating thread.
         ' If these threads are different, it returns true.
         If Me.rtLog.InvokeRequired Then
