@@ -1,5 +1,5 @@
-' One test a job of shared/JOBS.md, 2 to 9, on the real form against the board stand-in.
-Public Class JobTests
+' Each use of the window, on the real form against the board stand-in.
+Public Class FormTests
 
     <Fact>
     Public Sub OpenAndCloseThePortAndClosingTheWindowClosesIt()
